@@ -48,7 +48,7 @@ Public Class FrmHome
 
     End Sub
 
-    Private Sub BtnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnQuit.Click
 
         If ResoultionChanged = True Then
             ResolutionChanger.SetResolution(OldWidth, OldHeight)
