@@ -138,7 +138,7 @@ Public Class FrmLogin
         End If
     End Sub
 
-    Private Sub BtnQuit_Click(sender As Object, e As EventArgs) Handles BtnQuit.Click
+    Public Sub BtnQuit_Click(sender As Object, e As EventArgs) Handles BtnQuit.Click
 
         ' This goes before Application.Exit so the display returns to its old mode first.
         If ResoultionChanged = True Then

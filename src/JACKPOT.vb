@@ -32,4 +32,17 @@ Public Module JACKPOT
         If hWnd <> IntPtr.Zero Then ShowWindow(hWnd, If(Visible, 5, 0))
     End Sub
 
+    ''' <summary>
+    ''' Prints the receipt of a claim or a cancel: the ticket's barcode and the amount paid back.
+    ''' </summary>
+    Public Sub PrintClaimReceipt(ByVal BarcodeId As String, ByVal Win As String)
+        Dim Lines() As String = {TicketBrandName, "",
+                                 "Agent  : " & UserName,
+                                 "Date   : " & Format(Now, "dd-MM-yyyy hh:mm:ss tt"),
+                                 "Barcode: " & BarcodeId,
+                                 "Amount : Rs " & Win, ""}
+        My.Forms.FrmPrint.Intializaton(Lines, 8, FontStyle.Bold)
+        My.Forms.FrmPrint.BtnPrint_Click(Nothing, Nothing)
+    End Sub
+
 End Module
