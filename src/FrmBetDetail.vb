@@ -238,9 +238,9 @@ Public Class FrmBetDetail
 
         If Response.Length > 0 Then
             If Response.Length > 1 Then
-                ' The loop below writes rows LBound through UBound, so the grid must hold at least
-                ' Response.Length rows before it runs.
-                DgvBetDetail.Rows.Insert(LBound(Response), Response.Length - 1)
+                ' The loop below writes rows LBound through UBound, so the grid must hold
+                ' Response.Length rows before it runs; the new row at the end takes no values.
+                DgvBetDetail.Rows.Insert(LBound(Response), Response.Length)
             Else
                 DgvBetDetail.Rows.Insert(LBound(Response), Response.Length)
             End If

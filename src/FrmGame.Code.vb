@@ -231,13 +231,6 @@ Partial Public Class FrmGame
         MsgBox("Win " & Win, MsgBoxStyle.Information)
         TbTSN.Text = ""
     End Sub
-
-    Private Sub TbTSN_KeyDown(sender As Object, e As KeyEventArgs) Handles TbTSN.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            e.SuppressKeyPress = True
-            BtnClaim.PerformClick()
-        End If
-    End Sub
 #End Region
 
 #Region "other screens"
