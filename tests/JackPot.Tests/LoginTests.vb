@@ -21,4 +21,14 @@ Public Class LoginTests
         Assert.False(IsLogin)
     End Sub
 
+    <Fact>
+    Public Sub AServerThatDoesNotAnswerIsSaid()
+        NewServer()
+        Server.Stop()
+        Server = Nothing
+        Dim Api As New ClsAPI
+        Assert.False(Api.Login("1001", "1234"))
+        Assert.StartsWith("Server not responding: ", Api.GetLastError)
+    End Sub
+
 End Class
