@@ -191,7 +191,7 @@ Partial Public Class FrmGame
 
     ''' <summary>
     ''' Prints a ticket's receipt. Barcodes holds its numbers, one entry for each ticket; the
-    ''' receipt shows each number with its quantity. PurchaseTime is the draw the ticket is for,
+    ''' receipt shows each number with its quantity, four a line. PurchaseTime is the draw the ticket is for,
     ''' as bet details passes it, and PurchaseDate with Time the date and time of the receipt.
     ''' </summary>
     Public Sub PrintBuyReceipt(ByVal Barcodes As String, ByVal BarcodeId As String, ByVal Digit As Integer, ByVal Count As Integer, ByVal NumberOfBets As Integer, ByVal Amount As Double, ByVal Time As String, ByVal PurchaseDate As String, ByVal PurchaseTime As String, ByVal CashierName As String)
@@ -202,8 +202,10 @@ Partial Public Class FrmGame
             "Draw   : " & PurchaseTime,
             "Date   : " & Trim(PurchaseDate) & " " & Time,
             "Barcode: " & BarcodeId, ""}
-        For Each Number In Barcodes.Split(","c).GroupBy(Function(N) N)
-            Lines.Add("  " & Number.Key & " x " & Number.Count())
+        ' Four numbers a line, so that a whole ticket fits on the page.
+        Dim Numbers() As String = Barcodes.Split(","c).GroupBy(Function(N) N).Select(Function(N) (N.Key & " x " & N.Count()).PadRight(9)).ToArray()
+        For I As Integer = 0 To Numbers.Length - 1 Step 4
+            Lines.Add("  " & String.Join("", Numbers.Skip(I).Take(4)).TrimEnd())
         Next
         Lines.Add("")
         Lines.Add("Tickets: " & Count & "  Amount: Rs " & Format(Amount, "0.00"))

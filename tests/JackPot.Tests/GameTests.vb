@@ -49,7 +49,7 @@ Public Class GameTests
         Messages(Sub() Screen.BtnPrint.PerformClick())
         Dim Receipt() As String = Printed()
         Assert.Contains("Draw   : " & Screen.CbDrawTime.Text, Receipt)
-        Assert.Contains("  42 x 2", Receipt)
+        Assert.Contains("  24 x 1   42 x 2", Receipt)
         Assert.Contains("Tickets: 3  Amount: Rs 6.00", Receipt)
         Assert.Equal("", Screen.Tb42.Text)
         Assert.Equal("0", Screen.LbTicket.Text)

@@ -75,7 +75,7 @@ Public Class ScreenTests
         SelectRow(Screen, Other)
         Messages(Sub() Screen.BtnRePrint.PerformClick())
         Assert.Contains("Barcode: " & Other, Printed())
-        Assert.Contains("  07 x 2", Printed())
+        Assert.Contains("  07 x 2   70 x 1", Printed())
         Assert.Contains("Tickets: 3  Amount: Rs 6.00", Printed())
 
         Assert.Contains("Cancellation successful!", Messages(Sub() Screen.BtnTktCancel.PerformClick()))
