@@ -111,7 +111,8 @@ Public Class FrmBetDetail
             ' Barcodes is a comma-separated list. For example, "A,B,C" passes 3 as the count and 6
             ' as the doubled value.
             Dim arrBarcode() As String = Barcodes.Split(","c)
-            PurchaseDate = Format(Now, "dd-MM-yyyy ")
+            NumberOfBets = arrBarcode.Distinct.Count
+            PurchaseDate = Format(DtpDate.Value, "dd-MM-yyyy ")
             PurchaseTime = DgvBetDetail.SelectedRows(0).Cells(0).Value.ToString
 
             FrmGame.PrintBuyReceipt(Barcodes, BarcodeId, Digit, CInt(arrBarcode.Length.ToString), NumberOfBets, arrBarcode.Length * 2, Format(Now, "hh:mm:ss"), PurchaseDate, PurchaseTime, CashierName)
@@ -151,10 +152,9 @@ Public Class FrmBetDetail
                 Exit Sub
             End If
 
-            ' The selected row's time is joined to today's date, not to the date picked in
-            ' DtpDate, and compared with Now. Time text that CDate cannot parse throws and ends in
-            ' the catch below.
-            If CDate(Format(Now, "yyyy-MM-dd ") & DgvBetDetail.SelectedRows(0).Cells(0).Value.ToString).CompareTo(Now) < 0 Then
+            ' The selected row's time is joined to the date picked in DtpDate and compared with
+            ' Now. Time text that CDate cannot parse throws and ends in the catch below.
+            If CDate(Format(DtpDate.Value, "yyyy-MM-dd ") & DgvBetDetail.SelectedRows(0).Cells(0).Value.ToString).CompareTo(Now) < 0 Then
                 MsgBox("Time is over!", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
@@ -225,7 +225,7 @@ Public Class FrmBetDetail
     End Sub
 
     Private Sub DgvBetDetail_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DgvBetDetail.CellClick
-        If e.ColumnIndex = 1 Then
+        If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
             LbMsg.Text = DgvBetDetail(e.ColumnIndex, e.RowIndex).Value
         End If
     End Sub

@@ -54,6 +54,9 @@ Public Class ScreenTests
         Dim Row As DataGridViewRow = Screen.DgvBetDetail.Rows(0)
         Assert.Equal({Now.AddMinutes(5).ToString("HH:mm"), Barcode, "8", "Pending", "N"}, Row.Cells.Cast(Of DataGridViewCell).Select(Function(C) CStr(C.Value)))
 
+        ' A click on the barcode column's header, as .NET's grid reports it: row index -1.
+        GetType(FrmBetDetail).GetMethod("DgvBetDetail_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Screen, {Screen.DgvBetDetail, New DataGridViewCellEventArgs(1, -1)})
+
         Screen.DtpDate.Value = Today.AddDays(1)
         Assert.Empty(Messages(Sub() Screen.BtnView.PerformClick()))
         Assert.Equal("No Bet Details Found", Screen.LbMsg.Text)
@@ -105,6 +108,15 @@ Public Class ScreenTests
         SelectRow(Screen, Barcode)
         Assert.Equal({"Time is over!"}, Messages(Sub() Screen.BtnTktCancel.PerformClick()))
         Assert.Equal("Pending", Screen.DgvBetDetail.SelectedRows(0).Cells(3).Value)
+
+        ' Yesterday's ticket for a draw at a time of day still to come today.
+        Server.Clock = Function() Now.AddDays(-1)
+        Dim Yesterdays As String = Buy(New Dictionary(Of String, Integer) From {{"12", 1}})
+        Server.Clock = Function() Now
+        Screen.DtpDate.Value = Today.AddDays(-1)
+        Screen.BtnView.PerformClick()
+        SelectRow(Screen, Yesterdays)
+        Assert.Equal({"Time is over!"}, Messages(Sub() Screen.BtnTktCancel.PerformClick()))
     End Sub
 
 End Class
