@@ -24,6 +24,12 @@ Public Class FrmPrint
 
     Private prp_moReturn As ManagementObjectCollection
 
+    ''' <summary>
+    ''' The paper size that SetDefaultPageSize found for the next print; Nothing keeps the
+    ''' printer's default.
+    ''' </summary>
+    Private prp_PaperSize As PaperSize
+
     Private Sub FrmPrint_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Text = Title
     End Sub
@@ -33,8 +39,8 @@ Public Class FrmPrint
             LsbBill.Items.Clear()
             LsbBill.Items.AddRange(PrintLines)
             PrinterCollection(CbPrinters)
-            ' Must run after PrinterCollection, because CbPrinters.Text is the printer it selected
-            ' at index 0.
+            ' Must run after PrinterCollection, because CbPrinters.Text is the printer it selected:
+            ' the default printer where it is listed, else the one at index 0.
             PinterPaperSizeCollection(CbPrinters.Text, CbPaperSizes)
             ' An exception in an earlier step skips these assignments, so size 8 and the Regular
             ' style stay in use.
@@ -86,7 +92,7 @@ Public Class FrmPrint
                     i += 1
                 Next
 
-                If prnListBox.Items.Count > 0 Then prnListBox.SelectedIndex = 0
+                If prnListBox.Items.Count > 0 Then prnListBox.SelectedIndex = Math.Max(0, prnListBox.Items.IndexOf(New PrinterSettings().PrinterName))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -124,13 +130,15 @@ Public Class FrmPrint
     End Sub
 
     ''' <summary>
-    ''' Sizes are matched by their ToString text, the same text shown in CbPaperSizes.
+    ''' Sizes are matched by their ToString text, the same text shown in CbPaperSizes. A size other
+    ''' than the printer's default is kept in prp_PaperSize for PrintReceipt.
     ''' </summary>
     Private Function SetDefaultPageSize(ByVal PrinterName As String, ByVal PaperSize As String) As Boolean
         Try
             Dim oRetStatus As Boolean = False
+            prp_PaperSize = Nothing
 
-            If Not String.IsNullOrEmpty(PrinterName) Or Not String.IsNullOrEmpty(PaperSize) Then
+            If Not String.IsNullOrEmpty(PrinterName) AndAlso Not String.IsNullOrEmpty(PaperSize) Then
                 Dim ps As New PrinterSettings()
 
                 With ps
@@ -139,7 +147,7 @@ Public Class FrmPrint
 
                     For Each psize As PaperSize In .PaperSizes
                         If psize.ToString = PaperSize Then
-                            .DefaultPageSettings.PaperSize = psize
+                            prp_PaperSize = psize
                             Return True
                         End If
                     Next psize
@@ -172,15 +180,16 @@ Public Class FrmPrint
                     End With
                 End With
 
-                Dim newDoc As New PrintDocument
-                newDoc.PrinterSettings = ps
-                newDoc.DocumentName = "Invoice"
-                AddHandler newDoc.PrintPage, AddressOf PrintPageHandler
-                ' Print returns only after every page is rendered, so removing the handler
-                ' afterwards is in order.
-                newDoc.Print()
-                RemoveHandler newDoc.PrintPage, AddressOf PrintPageHandler
-                newDoc.Dispose()
+                Using newDoc As New PrintDocument
+                    newDoc.PrinterSettings = ps
+                    If prp_PaperSize IsNot Nothing Then newDoc.DefaultPageSettings.PaperSize = prp_PaperSize
+                    newDoc.DocumentName = "Invoice"
+                    AddHandler newDoc.PrintPage, AddressOf PrintPageHandler
+                    ' Print returns only after every page is rendered, so removing the handler
+                    ' afterwards is in order.
+                    newDoc.Print()
+                    RemoveHandler newDoc.PrintPage, AddressOf PrintPageHandler
+                End Using
             End With
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -196,22 +205,24 @@ Public Class FrmPrint
         printRec.Width = 50
 
         ' A monospace font keeps receipt columns aligned, as in LsbBill.
-        Dim fnt As New Font("Courier New", prp_FontSize)
+        Using fnt As New Font("Courier New", prp_FontSize), StyledFont As New Font(fnt, prp_FontStyle)
 
-        Dim strForPrinting As New StringBuilder
+            Dim strForPrinting As New StringBuilder
 
-        For Each Item As Object In LsbBill.Items
-            strForPrinting.Append(Item & vbNewLine)
-        Next
+            For Each Item As Object In LsbBill.Items
+                strForPrinting.Append(Item & vbNewLine)
+            Next
 
-        args.Graphics.DrawString(strForPrinting.ToString, New Font(fnt, prp_FontStyle), Brushes.Black, prp_TextX, prp_TextY)
+            args.Graphics.DrawString(strForPrinting.ToString, StyledFont, Brushes.Black, prp_TextX, prp_TextY)
+        End Using
     End Sub
 
     Public Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
         Try
             If LsbBill IsNot Nothing Then
                 If LsbBill.Items.Count > 0 Then
-                    PrintReceipt()
+                    SetDefaultPageSize(CbPrinters.Text, CbPaperSizes.Text)
+                    PrintReceipt(CbPrinters.Text)
                 End If
             End If
         Catch ex As Exception
