@@ -69,33 +69,33 @@ Public Class FrmReport
             TbReport.AppendText("From " & DtpFromDate.Value.ToShortDateString & " To " & DtpToDate.Value.ToShortDateString & vbCrLf)
             TbReport.AppendText(dv & vbCrLf)
 
-            ' RSet right-aligns each amount in 10 characters, so 1500 shows as "   1500.00";
-            ' anything longer than 10 characters is cut to 10.
-            TbReport.AppendText("Gross Sales Amount: " & RSet(Format(Reportrecord(0).playpoints, "0.00"), col) & vbCrLf)
-            TbReport.AppendText("Cancelled Amount  : " & RSet(Format(Reportrecord(0).cancelpoints, "0.00"), col) & vbCrLf)
+            ' Amounts are right-aligned in 10 characters, so 1500 shows as "   1500.00"; PadLeft shows
+            ' a longer amount whole.
+            TbReport.AppendText("Gross Sales Amount: " & Format(Reportrecord(0).playpoints, "0.00").PadLeft(col) & vbCrLf)
+            TbReport.AppendText("Cancelled Amount  : " & Format(Reportrecord(0).cancelpoints, "0.00").PadLeft(col) & vbCrLf)
             TbReport.AppendText(dv & vbCrLf)
 
             Dim NetSalesAmount As Double = Reportrecord(0).playpoints - Reportrecord(0).cancelpoints
-            TbReport.AppendText("Net Sales Amount  : " & RSet(Format(NetSalesAmount, "0.00"), col) & vbCrLf)
-            TbReport.AppendText("Payout Amount     : " & RSet(Format(Reportrecord(0).claimpoints, "0.00"), col) & vbCrLf)
+            TbReport.AppendText("Net Sales Amount  : " & Format(NetSalesAmount, "0.00").PadLeft(col) & vbCrLf)
+            TbReport.AppendText("Payout Amount     : " & Format(Reportrecord(0).claimpoints, "0.00").PadLeft(col) & vbCrLf)
             TbReport.AppendText(dv & vbCrLf)
 
             Dim OperatorBalance As Double = NetSalesAmount - Reportrecord(0).claimpoints
-            TbReport.AppendText("Operator Balance  : " & RSet(Format(OperatorBalance, "0.00"), col) & vbCrLf)
+            TbReport.AppendText("Operator Balance  : " & Format(OperatorBalance, "0.00").PadLeft(col) & vbCrLf)
             TbReport.AppendText(dv & vbCrLf)
 
-            TbReport.AppendText("Retailer Discount : " & RSet(Format(Reportrecord(0).Commission, "0.00"), col) & vbCrLf)
+            TbReport.AppendText("Retailer Discount : " & Format(Reportrecord(0).Commission, "0.00").PadLeft(col) & vbCrLf)
             TbReport.AppendText("Sale Incentive    : " & RSet(Format(0, "0.00"), col) & vbCrLf)
             TbReport.AppendText("Payout Incentive  : " & RSet(Format(0, "0.00"), col) & vbCrLf)
             TbReport.AppendText(dv & vbCrLf)
 
             ' Both incentives are printed as 0, so total profit equals the commission.
-            TbReport.AppendText("Total Profit      : " & RSet(Format(Reportrecord(0).Commission, "0.00"), col) & vbCrLf)
+            TbReport.AppendText("Total Profit      : " & Format(Reportrecord(0).Commission, "0.00").PadLeft(col) & vbCrLf)
             TbReport.AppendText(dv & vbCrLf)
 
             ' For example, sales 1000, cancelled 100, payout 300 and commission 50 give net sales
             ' 900, operator balance 600 and 550 to pay.
-            TbReport.AppendText("Net To Pay        : " & RSet(Format(OperatorBalance - Reportrecord(0).Commission, "0.00"), col) & vbCrLf)
+            TbReport.AppendText("Net To Pay        : " & Format(OperatorBalance - Reportrecord(0).Commission, "0.00").PadLeft(col) & vbCrLf)
             TbReport.AppendText(dv & vbCrLf)
         End If
     End Sub
