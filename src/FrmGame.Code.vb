@@ -12,6 +12,7 @@ Partial Public Class FrmGame
             Me.BackgroundImage = Image.FromFile("Images/Hbackground.png")
         End If
         If IO.File.Exists("Images/Hbackground.jpg") Then
+            If Me.BackgroundImage IsNot Nothing Then Me.BackgroundImage.Dispose()
             Me.BackgroundImage = Image.FromFile("Images/Hbackground.jpg")
         End If
 

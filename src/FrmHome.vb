@@ -28,14 +28,17 @@ Public Class FrmHome
 
         Me.Text = Title
         'Hiển thị logo
-        pbLogo.ImageLocation = "Images/Jlogo.png"
-        pbLogo.Load()
+        If File.Exists("Images/Jlogo.png") Then
+            pbLogo.ImageLocation = "Images/Jlogo.png"
+            pbLogo.Load()
+        End If
         'Hiển thị background
         If File.Exists("Images/Hbackground.png") Then
             Me.BackgroundImage = Image.FromFile("Images/Hbackground.png")
         End If
         ' Checked after the PNG, so when both files exist the JPG background wins.
         If File.Exists("Images/Hbackground.jpg") Then
+            If Me.BackgroundImage IsNot Nothing Then Me.BackgroundImage.Dispose()
             Me.BackgroundImage = Image.FromFile("Images/Hbackground.jpg")
         End If
         'Ẩn bottom

@@ -51,6 +51,7 @@ Public Class FrmLogin
         End If
         ' This check comes after the .png check, so the .jpg wins when both files exist.
         If IO.File.Exists("Images/Hbackground.jpg") Then
+            If Me.BackgroundImage IsNot Nothing Then Me.BackgroundImage.Dispose()
             Me.BackgroundImage = Image.FromFile("Images/Hbackground.jpg")
         End If
 
