@@ -211,7 +211,7 @@ Partial Public Class FrmGame
         Lines.Add("")
         Lines.Add("Tickets: " & Count & "  Amount: Rs " & Format(Amount, "0.00"))
         Lines.Add("")
-        My.Forms.FrmPrint.Intializaton(Lines.ToArray(), 8, FontStyle.Bold)
+        My.Forms.FrmPrint.Initialization(Lines.ToArray(), 8, FontStyle.Bold)
         My.Forms.FrmPrint.BtnPrint_Click(Nothing, Nothing)
     End Sub
 

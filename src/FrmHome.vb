@@ -4,7 +4,7 @@ Public Class FrmHome
     Dim OldWidth As UInteger
     Dim OldHeight As UInteger
     Dim ResolutionChanger As New ResolutionChanger
-    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Supported As String = String.Empty
 
         'Nhảy vào phương thức Setting Resolution
@@ -14,7 +14,7 @@ Public Class FrmHome
                 ' of what to restore later.
                 OldHeight = Screen.PrimaryScreen.Bounds.Height
                 OldWidth = Screen.PrimaryScreen.Bounds.Width
-                ResoultionChanged = ResolutionChanger.SetResolution(1024, 768)
+                ResolutionChanged = ResolutionChanger.SetResolution(1024, 768)
             Else
                 ' Nothing has been changed yet at this point, so ending here needs no display or
                 ' taskbar restore.
@@ -53,7 +53,7 @@ Public Class FrmHome
 
     Private Sub BtnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnQuit.Click
 
-        If ResoultionChanged = True Then
+        If ResolutionChanged = True Then
             ResolutionChanger.SetResolution(OldWidth, OldHeight)
         End If
         If DEBUG_MODE = False Then

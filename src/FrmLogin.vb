@@ -26,11 +26,11 @@ Public Class FrmLogin
         If DEBUG_MODE = 0 Then
             If ResolutionChanger.IsDisplayModeSupported(1024, 768, buff) Then
                 ' The original size is captured before switching so that BtnQuit can restore it.
-                ' The restore runs only when ResoultionChanged reports that the switch took
+                ' The restore runs only when ResolutionChanged reports that the switch took
                 ' effect.
                 OldHeight = CUInt(Screen.PrimaryScreen.Bounds.Height)
                 OldWidth = CUInt(Screen.PrimaryScreen.Bounds.Width)
-                ResoultionChanged = ResolutionChanger.SetResolution(1024, 768)
+                ResolutionChanged = ResolutionChanger.SetResolution(1024, 768)
             Else
                 MessageBox.Show("The mode '1024x768' is not supported", "Title_2Digit", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End
@@ -142,7 +142,7 @@ Public Class FrmLogin
     Public Sub BtnQuit_Click(sender As Object, e As EventArgs) Handles BtnQuit.Click
 
         ' This goes before Application.Exit so the display returns to its old mode first.
-        If ResoultionChanged = True Then
+        If ResolutionChanged = True Then
             ResolutionChanger.SetResolution(CInt(OldWidth), CInt(OldHeight))
         End If
 

@@ -34,14 +34,14 @@ Public Class FrmPrint
         Me.Text = Title
     End Sub
 
-    Public Sub Intializaton(ByVal PrintLines() As String, Optional ByVal _FontSize As Integer = 8, Optional ByVal _FontStyle As FontStyle = FontStyle.Regular)
+    Public Sub Initialization(ByVal PrintLines() As String, Optional ByVal _FontSize As Integer = 8, Optional ByVal _FontStyle As FontStyle = FontStyle.Regular)
         Try
             LsbBill.Items.Clear()
             LsbBill.Items.AddRange(PrintLines)
             PrinterCollection(CbPrinters)
             ' Must run after PrinterCollection, because CbPrinters.Text is the printer it selected:
             ' the default printer where it is listed, else the one at index 0.
-            PinterPaperSizeCollection(CbPrinters.Text, CbPaperSizes)
+            PrinterPaperSizeCollection(CbPrinters.Text, CbPaperSizes)
             ' An exception in an earlier step skips these assignments, so size 8 and the Regular
             ' style stay in use.
             prp_FontSize = _FontSize
@@ -99,7 +99,7 @@ Public Class FrmPrint
         End Try
     End Sub
 
-    Private Sub PinterPaperSizeCollection(ByVal PrinterName As String, ByVal ColList As ComboBox)
+    Private Sub PrinterPaperSizeCollection(ByVal PrinterName As String, ByVal ColList As ComboBox)
         Try
             ColList.Items.Clear()
 

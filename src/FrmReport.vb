@@ -111,7 +111,7 @@ Public Class FrmReport
         ' The closing vbCrLf leaves an empty last element in the array of lines sent to the
         ' printer.
         Dim mysplit() As String = Split(TbReport.Text, vbCrLf)
-        My.Forms.FrmPrint.Intializaton(mysplit, 7, FontStyle.Bold)
+        My.Forms.FrmPrint.Initialization(mysplit, 7, FontStyle.Bold)
         My.Forms.FrmPrint.BtnPrint_Click(Nothing, Nothing)
     End Sub
 #End Region

@@ -22,7 +22,7 @@ Public Class FrmResult
     End Sub
     Private Sub ResultDetail()
         Dim Server As New ClsAPI
-        Dim ResultLimited(0) As ClsAPI.StructResult
+        Dim Results(0) As ClsAPI.StructResult
 
         LbGoResponse.Text = ""
         ' Cleared first so a failed fetch leaves an empty grid, not the previous day's rows.
@@ -33,18 +33,18 @@ Public Class FrmResult
         End If
 
         ' DtpDate.Text is in yyyy-MM-dd form because the picker uses that custom format.
-        If Server.Result(DtpDate.Text, ResultLimited) = False Then
+        If Server.Result(DtpDate.Text, Results) = False Then
             MsgBox("Result Response Failed! " & Server.GetLastError, MsgBoxStyle.Exclamation)
             LbGoResponse.Text = Server.GetLastError
             Exit Sub
         End If
 
-        DgvResult.Rows.Insert(LBound(ResultLimited), UBound(ResultLimited) + 1)
-        For I As Integer = LBound(ResultLimited) To UBound(ResultLimited)
-            DgvResult.Item(0, I).Value = ResultLimited(I).TimeStamp
+        DgvResult.Rows.Insert(LBound(Results), UBound(Results) + 1)
+        For I As Integer = LBound(Results) To UBound(Results)
+            DgvResult.Item(0, I).Value = Results(I).TimeStamp
             ' Pads the result to two digits, so 7 shows as "07".
-            DgvResult.Item(1, I).Value = CType((ResultLimited(I).ResultVal.ToString), Integer).ToString("D2")
-            DgvResult.Item(2, I).Value = ResultLimited(I).Bonus.ToString
+            DgvResult.Item(1, I).Value = CType((Results(I).ResultVal.ToString), Integer).ToString("D2")
+            DgvResult.Item(2, I).Value = Results(I).Bonus.ToString
         Next
     End Sub
 

@@ -6,7 +6,7 @@ Public Module JACKPOT
     Public DEBUG_MODE As Boolean = My.Settings.DebugMode
     Public DEMO_MODE As Boolean = False
     Public Title As String = "Jackpot 1.0"
-    Public ResoultionChanged As Boolean = False
+    Public ResolutionChanged As Boolean = False
 
     Public IsLogin As Boolean = False
     Public UserName As String = ""
@@ -41,7 +41,7 @@ Public Module JACKPOT
                                  "Date   : " & Format(Now, "dd-MM-yyyy hh:mm:ss tt"),
                                  "Barcode: " & BarcodeId,
                                  "Amount : Rs " & Win, ""}
-        My.Forms.FrmPrint.Intializaton(Lines, 8, FontStyle.Bold)
+        My.Forms.FrmPrint.Initialization(Lines, 8, FontStyle.Bold)
         My.Forms.FrmPrint.BtnPrint_Click(Nothing, Nothing)
     End Sub
 
