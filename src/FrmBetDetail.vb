@@ -115,7 +115,7 @@ Public Class FrmBetDetail
             PurchaseDate = Format(DtpDate.Value, "dd-MM-yyyy ")
             PurchaseTime = DgvBetDetail.SelectedRows(0).Cells(0).Value.ToString
 
-            FrmGame.PrintBuyReceipt(Barcodes, BarcodeId, Digit, CInt(arrBarcode.Length.ToString), NumberOfBets, arrBarcode.Length * 2, Format(Now, "hh:mm:ss"), PurchaseDate, PurchaseTime, CashierName)
+            FrmGame.PrintBuyReceipt(Barcodes, BarcodeId, Digit, arrBarcode.Length, NumberOfBets, arrBarcode.Length * 2, Format(Now, "hh:mm:ss"), PurchaseDate, PurchaseTime, CashierName)
 
         Catch ex As Exception
             MsgBox("Select an item! " & ex.Message, MsgBoxStyle.Exclamation)
@@ -237,13 +237,9 @@ Public Class FrmBetDetail
         If Response Is Nothing Then Return False
 
         If Response.Length > 0 Then
-            If Response.Length > 1 Then
-                ' The loop below writes rows LBound through UBound, so the grid must hold
-                ' Response.Length rows before it runs; the new row at the end takes no values.
-                DgvBetDetail.Rows.Insert(LBound(Response), Response.Length)
-            Else
-                DgvBetDetail.Rows.Insert(LBound(Response), Response.Length)
-            End If
+            ' The loop below writes rows LBound through UBound, so the grid must hold
+            ' Response.Length rows before it runs; the new row at the end takes no values.
+            DgvBetDetail.Rows.Insert(LBound(Response), Response.Length)
 
             For i As Integer = LBound(Response) To UBound(Response)
                 DgvBetDetail(0, i).Value = Response(i).Time

@@ -23,7 +23,7 @@ Public Class FrmLogin
 
         ' CHANGE RESOLUTION
         Dim buff As String = String.Empty
-        If DEBUG_MODE = 0 Then
+        If DEBUG_MODE = False Then
             If ResolutionChanger.IsDisplayModeSupported(1024, 768, buff) Then
                 ' The original size is captured before switching so that BtnQuit can restore it.
                 ' The restore runs only when ResolutionChanged reports that the switch took
@@ -56,7 +56,7 @@ Public Class FrmLogin
         End If
 
 
-        If DEBUG_MODE = 0 Then
+        If DEBUG_MODE = False Then
             ' TopMost and the hidden taskbar apply only outside debug mode. BtnQuit undoes the
             ' taskbar under the same condition.
             Me.TopMost = True
@@ -146,7 +146,7 @@ Public Class FrmLogin
             ResolutionChanger.SetResolution(CInt(OldWidth), CInt(OldHeight))
         End If
 
-        If DEBUG_MODE = 0 Then
+        If DEBUG_MODE = False Then
             SetTaskbarVisibility(True)
         End If
         Application.Exit()

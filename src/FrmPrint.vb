@@ -135,7 +135,6 @@ Public Class FrmPrint
     ''' </summary>
     Private Function SetDefaultPageSize(ByVal PrinterName As String, ByVal PaperSize As String) As Boolean
         Try
-            Dim oRetStatus As Boolean = False
             prp_PaperSize = Nothing
 
             If Not String.IsNullOrEmpty(PrinterName) AndAlso Not String.IsNullOrEmpty(PaperSize) Then
@@ -155,7 +154,7 @@ Public Class FrmPrint
                 End With
             End If
 
-            Return oRetStatus
+            Return False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -200,10 +199,6 @@ Public Class FrmPrint
     ''' HasMorePages is never set, so only one page prints and text past its end is lost.
     ''' </summary>
     Private Sub PrintPageHandler(ByVal sender As Object, ByVal args As System.Drawing.Printing.PrintPageEventArgs)
-        Dim printRec As New Rectangle
-        printRec.Height = 50
-        printRec.Width = 50
-
         ' A monospace font keeps receipt columns aligned, as in LsbBill.
         Using fnt As New Font("Courier New", prp_FontSize), StyledFont As New Font(fnt, prp_FontStyle)
 

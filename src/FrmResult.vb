@@ -43,7 +43,7 @@ Public Class FrmResult
         For I As Integer = LBound(Results) To UBound(Results)
             DgvResult.Item(0, I).Value = Results(I).TimeStamp
             ' Pads the result to two digits, so 7 shows as "07".
-            DgvResult.Item(1, I).Value = CType((Results(I).ResultVal.ToString), Integer).ToString("D2")
+            DgvResult.Item(1, I).Value = Results(I).ResultVal.ToString("D2")
             DgvResult.Item(2, I).Value = Results(I).Bonus.ToString
         Next
     End Sub
