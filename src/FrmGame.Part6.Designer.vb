@@ -1,10 +1,3 @@
-Imports AxWMPLib
-Imports System.Management
-Imports System.BitConverter
-Imports System.Math
-Imports System.Drawing.Imaging
-Imports Newtonsoft.Json
-Imports Newtonsoft.Json.Linq
 Partial Public Class FrmGame
     Inherits System.Windows.Forms.Form
 

@@ -1,10 +1,5 @@
-Imports System.Windows.Forms.VisualStyles
-Imports System.Security
-Imports System.Security.Permissions
 Imports System.Drawing
 Imports System.Windows.Forms
-Imports System.Windows.Forms.Form
-Imports System.Drawing.Drawing2D
 Imports JackPot.JACKPOT
 
 
